@@ -1,0 +1,89 @@
+Public Class Form1Tests
+
+    ''' <summary>Builds Form1 as Main does and shows it, so that Load runs and the window is laid out.</summary>
+    Private Shared Function Shown() As Form1
+        Dim form As New Form1()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>Mouse and keyboard input through the X server, as a user gives it, then the window's handling of it.</summary>
+    Private Shared Sub UserInput(ByVal xdotoolCommands As String)
+        Using xdotool As Process = Process.Start(New ProcessStartInfo("xdotool", xdotoolCommands) With {.UseShellExecute = False})
+            xdotool.WaitForExit()
+        End Using
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Private Shared Function GridView(ByVal form As Form, ByVal name As String) As DataGridView
+        Return Find(Of Control)(form, name).Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    Private Shared Function Cells(ByVal view As DataGridView, ByVal column As String) As String()
+        Return view.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(column).FormattedValue)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub MainWindowShowsEveryControlUsableAndApart()
+        Using form As Form1 = Shown()
+            Dim names As String() = {"TabControl1", "TabPage1", "RadioButton1", "RadioButton2", "TextBox1", "TextBox2", "TabPage2", "TextBox3", "TextBox4", "TextBox5",
+                                     "TabControl2", "TabPage3", "GridGroupingControl1", "TabPage4", "GridGroupingControl2", "Button1", "Button2"}
+            For Each name As String In names
+                Dim control As Control = Find(Of Control)(form, name)
+                Assert.True(control.Enabled, name)
+                Assert.Equal(name, control.Text)
+                For Each sibling As Control In control.Parent.Controls
+                    If sibling IsNot control AndAlso Not TypeOf sibling Is TabPage Then Assert.False(sibling.Bounds.IntersectsWith(control.Bounds), name & " overlaps " & sibling.Name)
+                Next
+            Next
+            Assert.True({"TabControl1", "TabControl2", "Button1", "Button2", "TextBox1", "RadioButton1"}.All(Function(name) Find(Of Control)(form, name).Visible))
+
+            Dim box As TextBox = Find(Of TextBox)(form, "TextBox1")
+            Dim radio As RadioButton = Find(Of RadioButton)(form, "RadioButton2")
+            Dim inBox As Point = box.PointToScreen(New Point(10, 10))
+            Dim onRadio As Point = radio.PointToScreen(New Point(6, radio.Height \ 2))
+            UserInput($"mousemove {inBox.X} {inBox.Y} click 1 key ctrl+a type abc")
+            UserInput($"mousemove {onRadio.X} {onRadio.Y} click 1")
+            Assert.Equal("abc", box.Text)
+            Assert.True(radio.Checked)
+            Assert.False(Find(Of RadioButton)(form, "RadioButton1").Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GridsShowTheirColumnsHeadersAndSortOrder()
+        Using form As Form1 = Shown()
+            Dim grid1 As DataGridView = GridView(form, "GridGroupingControl1")
+            Dim grid2 As DataGridView = GridView(form, "GridGroupingControl2")
+            Assert.Equal({"PrintThis", "AccessionNum1", "AccessionNum2", "PatientID", "OrderID", "PatientName", "PrimaryID", "SecondaryID", "Julian"},
+                         grid1.Columns.Cast(Of DataGridViewColumn)().Select(Function(column) column.HeaderText))
+            Assert.Equal({"地點代碼", "地點", "收費代碼", "收費名稱", "開單日期", "優先代碼", "優先等級", "備註", "採檢日期"},
+                         grid2.Columns.Cast(Of DataGridViewColumn)().Select(Function(column) column.HeaderText))
+            Assert.Equal({"LocationCode", "Location", "ChargeCode", "ChargeName", "DateOrdered", "PriorityCode", "PriorityName", "Comment", "DateCollected"},
+                         grid2.Columns.Cast(Of DataGridViewColumn)().Select(Function(column) column.DataPropertyName))
+            Assert.Equal(24, grid1.Parent.Controls.OfType(Of Label)().Single(Function(caption) caption.Text = "vwUSR_GetPatientOrders").Height)
+
+            Dim table As DataTable = CType(Find(Of GridGroupingControl)(form, "GridGroupingControl1").DataSource, DataTable)
+            For Each code As String In {"T-2", "T-3", "T-1"}
+                Dim row As DataRow = table.NewRow()
+                row("AccessionNum1") = code
+                row("LocationCode") = code
+                table.Rows.Add(row)
+            Next
+            Application.DoEvents()
+            For Each shown As String() In {Cells(grid1, "AccessionNum1"), Cells(grid2, "LocationCode")}
+                Assert.Equal({"T-1", "T-2", "T-3"}, shown.Where(Function(code) code.StartsWith("T-")))
+                Assert.Equal(shown.OrderBy(Function(code) code, StringComparer.Ordinal), shown)
+            Next
+        End Using
+    End Sub
+
+End Class
