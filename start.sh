@@ -1,8 +1,9 @@
 #!/usr/bin/env bash
-# The README's start command: builds the program and opens its window, under Xvfb where there is no display.
+# The README's start command: builds the program, starts the stand-in SQL Server where it is not running, and opens the window, under Xvfb where there is no display.
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src -v q -nologo
+bash stubs/SqlServer/start.sh > /dev/null
 if [ -n "${DISPLAY:-}" ]; then
     exec mono src/bin/Debug/net48/BugofChineseColumnHeader.exe
 fi

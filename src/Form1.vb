@@ -25,6 +25,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        SqlDataAdapter1.Fill(DataSet11)
     End Sub
 End Class

@@ -8,5 +8,7 @@ if ! dpkg -s $packages >/dev/null 2>&1; then
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $packages >/dev/null
 fi
 dotnet build tests/BugofChineseColumnHeader.Tests -v q -nologo
+server=$(bash stubs/SqlServer/start.sh)
+trap '[ -z "$server" ] || kill "$server"' EXIT
 xvfb-run -a -s "-screen 0 1024x768x24" mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
     tests/BugofChineseColumnHeader.Tests/bin/Debug/net48/BugofChineseColumnHeader.Tests.dll -parallel none

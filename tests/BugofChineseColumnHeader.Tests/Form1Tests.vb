@@ -86,4 +86,21 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LoadFillsBothGridsWithThePatientOrders()
+        Using form As Form1 = Shown()
+            Dim table As DataTable = CType(Find(Of GridGroupingControl)(form, "GridGroupingControl1").DataSource, DataTable)
+            Assert.Equal({"A2026-0003", "A2026-0001", "A2026-0005", "A2026-0002", "A2026-0004"}, table.Rows.Cast(Of DataRow)().Select(Function(row) row("AccessionNum1")))
+            Assert.Equal(CShort(348), table.Rows(0)("Julian"))
+            Assert.Equal(New DateTime(2026, 12, 15, 11, 5, 30), table.Rows(2)("DateCollected"))
+
+            Dim grid1 As DataGridView = GridView(form, "GridGroupingControl1")
+            Dim grid2 As DataGridView = GridView(form, "GridGroupingControl2")
+            Assert.Equal({"A2026-0001", "A2026-0002", "A2026-0003", "A2026-0004", "A2026-0005"}, Cells(grid1, "AccessionNum1"))
+            Assert.Equal({"林小美", "張淑芬", "陳大文", "李建國", "王志明"}, Cells(grid1, "PatientName"))
+            Assert.Equal({"W01", "W02", "W03", "W04", "W05"}, Cells(grid2, "LocationCode"))
+            Assert.Equal("", Cells(grid2, "DateCollected").Last())
+        End Using
+    End Sub
+
 End Class
