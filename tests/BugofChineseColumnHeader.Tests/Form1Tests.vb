@@ -44,7 +44,9 @@ Public Class Form1Tests
                     If sibling IsNot control AndAlso Not TypeOf sibling Is TabPage Then Assert.False(sibling.Bounds.IntersectsWith(control.Bounds), name & " overlaps " & sibling.Name)
                 Next
             Next
-            Assert.True({"TabControl1", "TabControl2", "Button1", "Button2", "TextBox1", "RadioButton1"}.All(Function(name) Find(Of Control)(form, name).Visible))
+            For Each name As String In {"TabControl1", "TabPage1", "RadioButton1", "RadioButton2", "TextBox1", "TextBox2", "TabControl2", "TabPage3", "GridGroupingControl1", "Button1", "Button2"}
+                Assert.True(Find(Of Control)(form, name).Visible, name & " (on the pages shown first)")
+            Next
 
             Dim box As TextBox = Find(Of TextBox)(form, "TextBox1")
             Dim radio As RadioButton = Find(Of RadioButton)(form, "RadioButton2")
