@@ -127,7 +127,7 @@ Module Program
         Return CType(reply.BaseStream, MemoryStream).ToArray()
     End Function
 
-    ''' <summary>Wire types: INTN of 1/2/4/8 bytes, BITN, DATETIMN, else NVARCHAR; from the declared column type.</summary>
+    ''' <summary>Wire types: INTN of 2/4/8 bytes (the value gives the size), BITN, DATETIMN, else NVARCHAR; from the declared column type.</summary>
     Private Enum WireType
         SmallInt = 2
         Int = 4
