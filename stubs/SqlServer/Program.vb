@@ -176,7 +176,8 @@ Module Program
                     Case WireType.Bit
                         reply.Write(New Byte() {1, If(reader.GetBoolean(i), 1, 0)})
                     Case WireType.DateTime
-                        Dim value As DateTime = reader.GetDateTime(i)
+                        ' Rounded to the nearest 1/300 s, the unit SQL Server keeps (half a unit added, then cut off below).
+                        Dim value As DateTime = reader.GetDateTime(i).AddTicks(TimeSpan.TicksPerSecond \ 600)
                         reply.Write(CByte(8))
                         reply.Write((value.Date - New DateTime(1900, 1, 1)).Days)
                         reply.Write(CUInt(value.TimeOfDay.Ticks * 300 \ TimeSpan.TicksPerSecond))

@@ -94,6 +94,7 @@ Public Class Form1Tests
             Dim table As DataTable = CType(Find(Of GridGroupingControl)(form, "GridGroupingControl1").DataSource, DataTable)
             Assert.Equal({"A2026-0003", "A2026-0001", "A2026-0005", "A2026-0002", "A2026-0004"}, table.Rows.Cast(Of DataRow)().Select(Function(row) row("AccessionNum1")))
             Assert.Equal(CShort(348), table.Rows(0)("Julian"))
+            Assert.Equal(New DateTime(2026, 12, 14, 8, 30, 0, 123), table.Rows(0)("DateOrdered"))
             Assert.Equal(New DateTime(2026, 12, 15, 11, 5, 30), table.Rows(2)("DateCollected"))
 
             Dim grid1 As DataGridView = GridView(form, "GridGroupingControl1")
