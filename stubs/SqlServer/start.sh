@@ -3,7 +3,7 @@
 # (nothing where it was already running). First points the program's dbserver.example at this machine (as root).
 set -euo pipefail
 cd "$(dirname "$0")"
-grep -qx '127.0.0.1 dbserver.example' /etc/hosts || echo '127.0.0.1 dbserver.example' >> /etc/hosts
+grep -qx '127.0.0.1 dbserver.example' /etc/hosts || { [ -z "$(tail -c1 /etc/hosts)" ] || echo; echo '127.0.0.1 dbserver.example'; } >> /etc/hosts
 listening() { (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; }
 listening && exit 0
 dotnet build -v q -nologo >&2
