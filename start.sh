@@ -4,7 +4,6 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src -v q -nologo
 bash stubs/SqlServer/start.sh > /dev/null
-if [ -n "${DISPLAY:-}" ]; then
-    exec mono src/bin/Debug/net48/BugofChineseColumnHeader.exe
-fi
-exec xvfb-run -a -s "-screen 0 1024x768x24" mono src/bin/Debug/net48/BugofChineseColumnHeader.exe
+display=()
+[ -n "${DISPLAY:-}" ] || display=(xvfb-run -a -s "-screen 0 1024x768x24")
+exec "${display[@]}" mono src/bin/Debug/net48/BugofChineseColumnHeader.exe
