@@ -80,7 +80,7 @@ Module Program
 
     ''' <summary>LOGINACK for TDS 7.4, the database that the LOGIN7 message asks for, and DONE.</summary>
     Private Function LoginReply(ByVal login As Byte()) As Byte()
-        Dim database As String = Encoding.Unicode.GetString(login, BitConverter.ToUInt16(login, 68), BitConverter.ToUInt16(login, 70) * 2)
+        Dim catalog As String = Encoding.Unicode.GetString(login, BitConverter.ToUInt16(login, 68), BitConverter.ToUInt16(login, 70) * 2)
         Dim reply As New BinaryWriter(New MemoryStream())
         WriteToken(reply, &HAD, Sub(body)
                                     body.Write(CByte(1))
@@ -90,7 +90,7 @@ Module Program
                                 End Sub)
         WriteToken(reply, &HE3, Sub(body)
                                     body.Write(CByte(1))
-                                    WriteBVarChar(body, database)
+                                    WriteBVarChar(body, catalog)
                                     WriteBVarChar(body, "")
                                 End Sub)
         WriteDone(reply, 0, 0)
